@@ -1,8 +1,12 @@
 #!/usr/bin/env bash
-# Builds the program and its tests, then runs the tests under Mono and Xvfb.
+# Builds the program and its tests, starts the SQL Server stand-in on an empty database, then runs
+# the tests under Mono and Xvfb.
 set -euo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests/CrimeFileSystem.Tests.vbproj -nologo -v q
+data=$(mktemp -d)
+server=$(bash stubs/start-sql-server.sh "$data")
+trap 'kill $server; rm -rf "$data"' EXIT
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 set +e
 xvfb-run -a mono "$runner" tests/bin/Debug/net48/CrimeFileSystem.Tests.dll -parallel none | tee /tmp/crime-file-system-tests.log
