@@ -23,6 +23,9 @@ Partial Class Form2
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.FIRRegisterButton = New System.Windows.Forms.Button()
+        Me.ComplaintRegisterButton = New System.Windows.Forms.Button()
+        Me.CriminalRecordButton = New System.Windows.Forms.Button()
+        Me.PostMortemButton = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'FIRRegisterButton
@@ -34,11 +37,41 @@ Partial Class Form2
         Me.FIRRegisterButton.Text = "FIR Register"
         Me.FIRRegisterButton.UseVisualStyleBackColor = True
         '
+        'ComplaintRegisterButton
+        '
+        Me.ComplaintRegisterButton.Location = New System.Drawing.Point(67, 70)
+        Me.ComplaintRegisterButton.Name = "ComplaintRegisterButton"
+        Me.ComplaintRegisterButton.Size = New System.Drawing.Size(150, 30)
+        Me.ComplaintRegisterButton.TabIndex = 1
+        Me.ComplaintRegisterButton.Text = "Complaint Register"
+        Me.ComplaintRegisterButton.UseVisualStyleBackColor = True
+        '
+        'CriminalRecordButton
+        '
+        Me.CriminalRecordButton.Location = New System.Drawing.Point(67, 110)
+        Me.CriminalRecordButton.Name = "CriminalRecordButton"
+        Me.CriminalRecordButton.Size = New System.Drawing.Size(150, 30)
+        Me.CriminalRecordButton.TabIndex = 2
+        Me.CriminalRecordButton.Text = "Criminal Record"
+        Me.CriminalRecordButton.UseVisualStyleBackColor = True
+        '
+        'PostMortemButton
+        '
+        Me.PostMortemButton.Location = New System.Drawing.Point(67, 150)
+        Me.PostMortemButton.Name = "PostMortemButton"
+        Me.PostMortemButton.Size = New System.Drawing.Size(150, 30)
+        Me.PostMortemButton.TabIndex = 3
+        Me.PostMortemButton.Text = "Post Mortem"
+        Me.PostMortemButton.UseVisualStyleBackColor = True
+        '
         'Form2
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(284, 261)
+        Me.Controls.Add(Me.ComplaintRegisterButton)
+        Me.Controls.Add(Me.CriminalRecordButton)
+        Me.Controls.Add(Me.PostMortemButton)
         Me.Controls.Add(Me.FIRRegisterButton)
         Me.Name = "Form2"
         Me.Text = "Crime File System"
@@ -46,4 +79,7 @@ Partial Class Form2
 
     End Sub
     Friend WithEvents FIRRegisterButton As System.Windows.Forms.Button
+    Friend WithEvents ComplaintRegisterButton As System.Windows.Forms.Button
+    Friend WithEvents CriminalRecordButton As System.Windows.Forms.Button
+    Friend WithEvents PostMortemButton As System.Windows.Forms.Button
 End Class

@@ -2,10 +2,6 @@ Imports Crime_File_System
 
 Public Class FirRegisterTests
 
-    Private Shared Function NewId() As String
-        Return "F" & (Date.Now.Ticks Mod 100000000).ToString()
-    End Function
-
     Private Shared Function OpenWithNewFir(ByVal id As String) As Form3
         Dim form As New Form3()
         form.Show()
@@ -18,7 +14,7 @@ Public Class FirRegisterTests
 
     <Fact>
     Public Sub AddedFirIsFoundByItsId()
-        Dim id = NewId()
+        Dim id = NewId("F")
         Using form = OpenWithNewFir(id)
             Assert.Null(MessageShownBy(AddressOf form.SaveButton.PerformClick))
             form.FIRIDTextBox.Text = id
@@ -30,7 +26,7 @@ Public Class FirRegisterTests
 
     <Fact>
     Public Sub EditedFirIsSavedAndDeletedFirIsGone()
-        Dim id = NewId()
+        Dim id = NewId("F")
         Using form = OpenWithNewFir(id)
             form.SaveButton.PerformClick()
             Type(form.FIR_tableDataGridView, "District", "Nashik")
@@ -47,7 +43,7 @@ Public Class FirRegisterTests
 
     <Fact>
     Public Sub RefusedSavesShowTheReasonAndKeepTheRows()
-        Dim id = NewId()
+        Dim id = NewId("F")
         Using form As New Form3()
             form.Show()
             form.AddButton.PerformClick()

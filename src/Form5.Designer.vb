@@ -1,0 +1,180 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form5
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Criminal_recordDataSet = New Crime_File_System.Criminal_recordDataSet()
+        Me.criminal_tableBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.criminal_tableTableAdapter = New Crime_File_System.Criminal_recordDataSetTableAdapters.criminal_tableTableAdapter()
+        Me.criminal_tableDataGridView = New System.Windows.Forms.DataGridView()
+        Me.cri_photoDataGridViewImageColumn = New System.Windows.Forms.DataGridViewImageColumn()
+        Me.CaseIDLabel = New System.Windows.Forms.Label()
+        Me.CaseIDTextBox = New System.Windows.Forms.TextBox()
+        Me.SearchButton = New System.Windows.Forms.Button()
+        Me.ShowAllButton = New System.Windows.Forms.Button()
+        Me.SaveButton = New System.Windows.Forms.Button()
+        Me.AddButton = New System.Windows.Forms.Button()
+        Me.PhotoButton = New System.Windows.Forms.Button()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        CType(Me.Criminal_recordDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.criminal_tableBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.criminal_tableDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Criminal_recordDataSet
+        '
+        Me.Criminal_recordDataSet.DataSetName = "Criminal_recordDataSet"
+        Me.Criminal_recordDataSet.EnforceConstraints = False
+        Me.Criminal_recordDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'criminal_tableBindingSource
+        '
+        Me.criminal_tableBindingSource.DataMember = "criminal_table"
+        Me.criminal_tableBindingSource.DataSource = Me.Criminal_recordDataSet
+        '
+        'criminal_tableTableAdapter
+        '
+        Me.criminal_tableTableAdapter.ClearBeforeFill = True
+        '
+        'criminal_tableDataGridView
+        '
+        Me.criminal_tableDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.criminal_tableDataGridView.AllowUserToAddRows = False
+        Me.criminal_tableDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.cri_photoDataGridViewImageColumn})
+        Me.criminal_tableDataGridView.DataSource = Me.criminal_tableBindingSource
+        Me.criminal_tableDataGridView.Location = New System.Drawing.Point(12, 41)
+        Me.criminal_tableDataGridView.Name = "criminal_tableDataGridView"
+        Me.criminal_tableDataGridView.RowTemplate.Height = 60
+        Me.criminal_tableDataGridView.Size = New System.Drawing.Size(760, 408)
+        Me.criminal_tableDataGridView.TabIndex = 7
+        '
+        'cri_photoDataGridViewImageColumn
+        '
+        Me.cri_photoDataGridViewImageColumn.DataPropertyName = "cri_photo"
+        Me.cri_photoDataGridViewImageColumn.HeaderText = "cri_photo"
+        Me.cri_photoDataGridViewImageColumn.ImageLayout = System.Windows.Forms.DataGridViewImageCellLayout.Zoom
+        Me.cri_photoDataGridViewImageColumn.Name = "cri_photo"
+        '
+        'CaseIDLabel
+        '
+        Me.CaseIDLabel.AutoSize = True
+        Me.CaseIDLabel.Location = New System.Drawing.Point(12, 15)
+        Me.CaseIDLabel.Name = "CaseIDLabel"
+        Me.CaseIDLabel.Size = New System.Drawing.Size(48, 13)
+        Me.CaseIDLabel.TabIndex = 0
+        Me.CaseIDLabel.Text = "Case ID:"
+        '
+        'CaseIDTextBox
+        '
+        Me.CaseIDTextBox.Location = New System.Drawing.Point(66, 12)
+        Me.CaseIDTextBox.Name = "CaseIDTextBox"
+        Me.CaseIDTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.CaseIDTextBox.TabIndex = 1
+        '
+        'SearchButton
+        '
+        Me.SearchButton.Location = New System.Drawing.Point(172, 10)
+        Me.SearchButton.Name = "SearchButton"
+        Me.SearchButton.Size = New System.Drawing.Size(75, 23)
+        Me.SearchButton.TabIndex = 2
+        Me.SearchButton.Text = "Search"
+        Me.SearchButton.UseVisualStyleBackColor = True
+        '
+        'ShowAllButton
+        '
+        Me.ShowAllButton.Location = New System.Drawing.Point(253, 10)
+        Me.ShowAllButton.Name = "ShowAllButton"
+        Me.ShowAllButton.Size = New System.Drawing.Size(75, 23)
+        Me.ShowAllButton.TabIndex = 3
+        Me.ShowAllButton.Text = "Show All"
+        Me.ShowAllButton.UseVisualStyleBackColor = True
+        '
+        'AddButton
+        '
+        Me.AddButton.Location = New System.Drawing.Point(334, 10)
+        Me.AddButton.Name = "AddButton"
+        Me.AddButton.Size = New System.Drawing.Size(75, 23)
+        Me.AddButton.TabIndex = 4
+        Me.AddButton.Text = "Add"
+        Me.AddButton.UseVisualStyleBackColor = True
+        '
+        'SaveButton
+        '
+        Me.SaveButton.Location = New System.Drawing.Point(415, 10)
+        Me.SaveButton.Name = "SaveButton"
+        Me.SaveButton.Size = New System.Drawing.Size(75, 23)
+        Me.SaveButton.TabIndex = 5
+        Me.SaveButton.Text = "Save"
+        Me.SaveButton.UseVisualStyleBackColor = True
+        '
+        'PhotoButton
+        '
+        Me.PhotoButton.Location = New System.Drawing.Point(496, 10)
+        Me.PhotoButton.Name = "PhotoButton"
+        Me.PhotoButton.Size = New System.Drawing.Size(75, 23)
+        Me.PhotoButton.TabIndex = 6
+        Me.PhotoButton.Text = "Photo"
+        Me.PhotoButton.UseVisualStyleBackColor = True
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.Filter = "Images|*.jpg;*.jpeg;*.png;*.bmp;*.gif|All files|*.*"
+        '
+        'Form5
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(784, 461)
+        Me.Controls.Add(Me.PhotoButton)
+        Me.Controls.Add(Me.SaveButton)
+        Me.Controls.Add(Me.AddButton)
+        Me.Controls.Add(Me.ShowAllButton)
+        Me.Controls.Add(Me.SearchButton)
+        Me.Controls.Add(Me.CaseIDTextBox)
+        Me.Controls.Add(Me.CaseIDLabel)
+        Me.Controls.Add(Me.criminal_tableDataGridView)
+        Me.Name = "Form5"
+        Me.Text = "Criminal Record"
+        CType(Me.Criminal_recordDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.criminal_tableBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.criminal_tableDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Criminal_recordDataSet As Crime_File_System.Criminal_recordDataSet
+    Friend WithEvents cri_photoDataGridViewImageColumn As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents criminal_tableBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents criminal_tableTableAdapter As Crime_File_System.Criminal_recordDataSetTableAdapters.criminal_tableTableAdapter
+    Friend WithEvents criminal_tableDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents CaseIDLabel As System.Windows.Forms.Label
+    Friend WithEvents CaseIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SearchButton As System.Windows.Forms.Button
+    Friend WithEvents ShowAllButton As System.Windows.Forms.Button
+    Friend WithEvents SaveButton As System.Windows.Forms.Button
+    Friend WithEvents AddButton As System.Windows.Forms.Button
+    Friend WithEvents PhotoButton As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+End Class
