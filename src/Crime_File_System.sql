@@ -63,3 +63,6 @@ CREATE TABLE [dbo].[Table_1] (
     [Username] NCHAR (10) NOT NULL,
     [Password] NCHAR (10) NOT NULL
 );
+
+-- The starting account.
+INSERT INTO [dbo].[Table_1] ([Username], [Password]) VALUES ('admin', 'admin');

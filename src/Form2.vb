@@ -1,5 +1,9 @@
 Public Class Form2
 
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If Form1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Me.Close()
+    End Sub
+
     Private Sub FIRRegisterButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FIRRegisterButton.Click
         Form3.Show()
     End Sub

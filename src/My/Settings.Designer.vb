@@ -133,6 +133,16 @@ Namespace My
                 Return CType(Me("pm_recordConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=Crime_File_System;User ID=sa;Password=sa")>  _
+        Public ReadOnly Property loginConnectionString() As String
+            Get
+                Return CType(Me("loginConnectionString"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
