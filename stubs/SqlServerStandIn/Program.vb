@@ -193,12 +193,10 @@ Friend Class Session
     Private Shared Function ReadValue(ByVal reader As BinaryReader) As Object
         Dim type = reader.ReadByte()
         Select Case type
-            Case &H26, &H68, &H6D, &H6F   ' INTN, BITN, FLTN, DATETIMN
+            Case &H26, &H6F   ' INTN, DATETIMN
                 reader.ReadByte()
                 Dim data = reader.ReadBytes(reader.ReadByte())
                 If data.Length = 0 Then Return DBNull.Value
-                If type = &H68 Then Return data(0) <> 0
-                If type = &H6D Then Return If(data.Length = 4, BitConverter.ToSingle(data, 0), BitConverter.ToDouble(data, 0))
                 If type = &H6F AndAlso data.Length = 4 Then
                     Return New DateTime(1900, 1, 1).AddDays(BitConverter.ToUInt16(data, 0)).AddMinutes(BitConverter.ToUInt16(data, 2))
                 End If
@@ -217,11 +215,11 @@ Friend Class Session
                 Dim data = reader.ReadBytes(length - 1)
                 Array.Resize(data, 16)
                 Return New Decimal(BitConverter.ToInt32(data, 0), BitConverter.ToInt32(data, 4), BitConverter.ToInt32(data, 8), Not positive, scale)
-            Case &HE7, &HEF, &HA7, &HAF, &HA5, &HAD   ' NVARCHAR, NCHAR, VARCHAR, CHAR, VARBINARY, BINARY
+            Case &HE7, &HEF, &HA5   ' NVARCHAR, NCHAR, VARBINARY
                 Dim maximum = reader.ReadUInt16()
-                If type <> &HA5 AndAlso type <> &HAD Then reader.ReadBytes(5)
+                If type <> &HA5 Then reader.ReadBytes(5)
                 Return Decoded(type, ReadBytes(reader, maximum = &HFFFF))
-            Case &H63, &H23, &H22   ' NTEXT, TEXT, IMAGE
+            Case &H63, &H22   ' NTEXT, IMAGE
                 reader.ReadInt32()
                 If type <> &H22 Then reader.ReadBytes(5)
                 Dim length = reader.ReadInt32()
@@ -247,11 +245,8 @@ Friend Class Session
 
     Private Shared Function Decoded(ByVal type As Byte, ByVal data As Byte()) As Object
         If data Is Nothing Then Return DBNull.Value
-        Select Case type
-            Case &HE7, &HEF, &H63 : Return Encoding.Unicode.GetString(data)
-            Case &HA7, &HAF, &H23 : Return Encoding.GetEncoding(28591).GetString(data)
-        End Select
-        Return data
+        If type = &HA5 OrElse type = &H22 Then Return data
+        Return Encoding.Unicode.GetString(data)
     End Function
 
     ' Runs each statement of a batch in turn and answers with its rows or its row count; the first
@@ -349,28 +344,22 @@ Friend Class Column
     Public Sub New(ByVal declaredType As String)
         Dim type = If(declaredType, "").ToLowerInvariant()
         Dim size = Regex.Match(type, "\((\d+)\s*,\s*(\d+)\)")
-        If type.Contains("char") OrElse type.Contains("text") Then
-            kind = "s"c
-        ElseIf type.Contains("image") OrElse type.Contains("binary") OrElse type.Contains("blob") Then
+        If type.Contains("image") Then
             kind = "b"c
-        ElseIf type.StartsWith("decimal") OrElse type.StartsWith("numeric") Then
+        ElseIf type.StartsWith("decimal") Then
             kind = "d"c
             If size.Success Then
                 precision = Byte.Parse(size.Groups(1).Value)
                 scale = Byte.Parse(size.Groups(2).Value)
             End If
-        ElseIf type.Contains("date") OrElse type.Contains("time") Then
+        ElseIf type.Contains("date") Then
             kind = "t"c
-        ElseIf type.Contains("int") Then
-            kind = "i"c
-        ElseIf type.Contains("real") OrElse type.Contains("floa") OrElse type.Contains("doub") Then
-            kind = "f"c
         Else
             kind = "s"c
         End If
     End Sub
 
-    ' nvarchar(max), varbinary(max), decimal(p, s), datetime, bigint or float.
+    ' nvarchar(max) for the texts and anything else, varbinary(max), decimal(p, s) or datetime.
     Public Sub WriteTypeInfo(ByVal writer As TokenWriter)
         Select Case kind
             Case "s"c
@@ -379,8 +368,6 @@ Friend Class Column
             Case "b"c : writer.Write(New Byte() {&HA5, &HFF, &HFF})
             Case "d"c : writer.Write(New Byte() {&H6A, 17, precision, scale})
             Case "t"c : writer.Write(New Byte() {&H6F, 8})
-            Case "i"c : writer.Write(New Byte() {&H26, 8})
-            Case "f"c : writer.Write(New Byte() {&H6D, 8})
         End Select
     End Sub
 
@@ -413,12 +400,6 @@ Friend Class Column
                 writer.Write(CByte(8))
                 writer.Write((time.Date - New DateTime(1900, 1, 1)).Days)
                 writer.Write(CUInt(Math.Round(time.TimeOfDay.Ticks * 3 / 100000.0)))
-            Case "i"c
-                writer.Write(CByte(8))
-                writer.Write(Convert.ToInt64(value, invariant))
-            Case "f"c
-                writer.Write(CByte(8))
-                writer.Write(Convert.ToDouble(value, invariant))
         End Select
     End Sub
 
