@@ -42,6 +42,19 @@ Public Class FirRegisterTests
     End Sub
 
     <Fact>
+    Public Sub ActWithAFractionIsStoredRoundedAndTheFirStaysEditable()
+        Dim id = NewId("F")
+        Using form = OpenWithNewFir(id)
+            Type(form.FIR_tableDataGridView, "Act", 302.5D)
+            form.SaveButton.PerformClick()
+            Dim grid = form.FIR_tableDataGridView
+            Assert.Equal(303D, grid.Rows(grid.Rows.Count - 1).Cells("Act").Value)
+            Type(grid, "District", "Nashik")
+            Assert.Null(MessageShownBy(AddressOf form.SaveButton.PerformClick))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RefusedSavesShowTheReasonAndKeepTheRows()
         Dim id = NewId("F")
         Using form As New Form3()

@@ -41,9 +41,32 @@ Module Program
                     command.ExecuteNonQuery()
                 End Using
             End If
+            RoundDecimals(connection)
             Return connection
         End SyncLock
     End Function
+
+    ' SQL Server stores a decimal rounded to the scale of its column: temporary triggers of the connection
+    ' round the new values of each decimal column the same way, so that they compare equal to those read back.
+    Private Sub RoundDecimals(ByVal connection As SqliteConnection)
+        Dim triggers As New StringBuilder()
+        Using columns As New SqliteCommand("SELECT m.name, c.name, c.type FROM sqlite_master m, pragma_table_info(m.name) c WHERE m.type = 'table'", connection)
+            Using reader = columns.ExecuteReader()
+                While reader.Read()
+                    Dim size = Regex.Match(reader.GetString(2), "^decimal\s*\(\s*\d+\s*,\s*(\d+)\s*\)", RegexOptions.IgnoreCase)
+                    If Not size.Success Then Continue While
+                    For Each change In {"INSERT", "UPDATE"}
+                        triggers.AppendFormat("CREATE TEMP TRIGGER [{0}_{1}_{2}] AFTER {2} ON [{0}] BEGIN UPDATE [{0}] SET [{1}] = ROUND([{1}], {3}) " &
+                                              "WHERE rowid = NEW.rowid AND typeof([{1}]) = 'real'; END;", reader.GetString(0), reader.GetString(1), change, size.Groups(1).Value)
+                    Next
+                End While
+            End Using
+        End Using
+        If triggers.Length = 0 Then Return
+        Using command As New SqliteCommand(triggers.ToString(), connection)
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
 
     Friend Function SplitStatements(ByVal sql As String) As List(Of String)
         Dim statements As New List(Of String)
