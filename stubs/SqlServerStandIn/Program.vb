@@ -31,7 +31,7 @@ Module Program
     End Function
 
     Friend Function OpenDatabase(ByVal name As String) As SqliteConnection
-        Dim file = Path.Combine(DataFolder, name & ".sqlite")
+        Dim file = Path.Combine(DataFolder, Path.GetFileName(name) & ".sqlite")
         SyncLock DatabaseLock
             Dim isNew = Not IO.File.Exists(file)
             Dim connection As New SqliteConnection("Data Source=" & file)
