@@ -226,8 +226,9 @@ Friend Class Session
                 If type = &H6F Then
                     Return New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(data, 0)).AddTicks(BitConverter.ToUInt32(data, 4) * 100000L \ 3)
                 End If
+                Dim unused = If(data.Length = 1, 0, 64 - 8 * data.Length)   ' tinyint is unsigned, the others keep their sign
                 Array.Resize(data, 8)
-                Return BitConverter.ToInt64(data, 0)
+                Return (BitConverter.ToInt64(data, 0) << unused) >> unused
             Case &H6A, &H6C   ' DECIMALN, NUMERICN
                 reader.ReadByte()
                 reader.ReadByte()
