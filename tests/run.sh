@@ -9,7 +9,8 @@ server=$(bash stubs/start-sql-server.sh "$data")
 trap 'kill $server; rm -rf "$data"' EXIT
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 set +e
-xvfb-run -a mono "$runner" tests/bin/Debug/net48/CrimeFileSystem.Tests.dll -parallel none | tee /tmp/crime-file-system-tests.log
+# Mono's file dialog opens in the desktop folder and refuses every file while that folder doesn't exist.
+XDG_DESKTOP_DIR="$data" xvfb-run -a mono "$runner" tests/bin/Debug/net48/CrimeFileSystem.Tests.dll -parallel none | tee /tmp/crime-file-system-tests.log
 status=${PIPESTATUS[0]}
 set -e
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' /tmp/crime-file-system-tests.log |
